@@ -274,6 +274,7 @@ End Sub
     End Sub
 
     Private Sub AdxRibbonButtonShowLicense_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButtonShowLicense.OnClick
+        ExcelApp.Run("vsExitCurrentSht", "ShowLicense")
     End Sub
 
     Private Sub AdxRibbonButtonShowHelp_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButtonShowHelp.OnClick

@@ -14,6 +14,10 @@ Partial Public Class AddinModule
         ExcelApp.Run("SScmdEdit")
     End Sub
 
+    Private Sub AdxRibbonButtonCosetupOpen_OnClick(ByVal sender As Object, ByVal control As IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButtonCosetupOpen.OnClick
+        ExcelApp.Run("ciSelectCo4Open")
+    End Sub
+
     Private Sub AdxRibbonButtonCoSetupAdd_OnClick(ByVal sender As Object, ByVal control As IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButtonCoSetupAdd.OnClick
         ExcelApp.Run("ciNewDataFile")
     End Sub
@@ -65,6 +69,10 @@ Partial Public Class AddinModule
 
     Private Sub AdxRibbonButtonESExit_OnClick(ByVal sender As Object, ByVal control As IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButtonESExit.OnClick
         ExcelApp.Run("esCmdExit")
+    End Sub
+
+    Private Sub AdxRibbonButtonESPayslip_OnClick(ByVal sender As Object, ByVal control As IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButtonESPayslip.OnClick
+        ExcelApp.Run("esCmdSwitchToPayslip")
     End Sub
 
     Private Sub AdxRibbonButtonEmpIndDelete_OnClick(ByVal sender As Object, ByVal control As IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButtonEmpIndDelete.OnClick
