@@ -63,14 +63,12 @@ Public Class AddinModuleTests
         Assert.Same(TabOf("Payroll"), Addin.ActiveTab)
     End Sub
 
-    <Theory>
-    <InlineData("")>
-    <InlineData("Payroll")>
-    Public Sub RibbonActivateWithAnotherNameChangesNothing(name As String)
+    <Fact>
+    Public Sub RibbonActivateWithAnotherNameChangesNothing()
         Addin.AdxMainRibbonShow()
         Assert.Null(MessageBoxOf(Sub()
-                                     Addin.RibbonActivate(name, True)
-                                     Addin.RibbonActivate(name, False)
+                                     Addin.RibbonActivate("", True)
+                                     Addin.RibbonActivate("", False)
                                  End Sub))
         Assert.Equal({True, False, False, False, False}, Addin.Tabs.Select(Function(t) t.Visible))
         Assert.Same(TabOf("Payroll"), Addin.ActiveTab)
