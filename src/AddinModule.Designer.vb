@@ -52,7 +52,7 @@ Partial Class AddinModule
         Me.AdxRibbonButtonEmpIndSearch = New AddinExpress.MSO.ADXRibbonButton(Me.components)
         Me.AdxRibbonButtonEmpIndExit = New AddinExpress.MSO.ADXRibbonButton(Me.components)
         Me.AdxRibbonTabEmployeeSetup = New AddinExpress.MSO.ADXRibbonTab(Me.components)
-        Me.AdxRibbonGroup7 = New AddinExpress.MSO.ADXRibbonGroup(Me.components)
+        Me.AdxRibbonGroupEmployeeSetup = New AddinExpress.MSO.ADXRibbonGroup(Me.components)
         Me.AdxRibbonButtonESPrev = New AddinExpress.MSO.ADXRibbonButton(Me.components)
         Me.AdxRibbonButtonESNext = New AddinExpress.MSO.ADXRibbonButton(Me.components)
         Me.AdxRibbonButtonESIndex = New AddinExpress.MSO.ADXRibbonButton(Me.components)
@@ -569,24 +569,24 @@ Partial Class AddinModule
         'AdxRibbonTabEmployeeSetup
         '
         Me.AdxRibbonTabEmployeeSetup.Caption = "Payroll Employee Setup"
-        Me.AdxRibbonTabEmployeeSetup.Controls.Add(Me.AdxRibbonGroup7)
+        Me.AdxRibbonTabEmployeeSetup.Controls.Add(Me.AdxRibbonGroupEmployeeSetup)
         Me.AdxRibbonTabEmployeeSetup.Id = "adxRibbonTab_0a5f4bcd2fdf4bca9674652f0234d41c"
         Me.AdxRibbonTabEmployeeSetup.Ribbons = CType(524288, AddinExpress.MSO.ADXRibbons)
         Me.AdxRibbonTabEmployeeSetup.Visible = False
         '
-        'AdxRibbonGroup7
+        'AdxRibbonGroupEmployeeSetup
         '
-        Me.AdxRibbonGroup7.Caption = "Employee Setup"
-        Me.AdxRibbonGroup7.Controls.Add(Me.AdxRibbonButtonESPrev)
-        Me.AdxRibbonGroup7.Controls.Add(Me.AdxRibbonButtonESNext)
-        Me.AdxRibbonGroup7.Controls.Add(Me.AdxRibbonButtonESIndex)
-        Me.AdxRibbonGroup7.Controls.Add(Me.AdxRibbonButtonESAdd)
-        Me.AdxRibbonGroup7.Controls.Add(Me.AdxRibbonButtonESSave)
-        Me.AdxRibbonGroup7.Controls.Add(Me.AdxRibbonButtonESExit)
-        Me.AdxRibbonGroup7.Controls.Add(Me.AdxRibbonButtonESPayslip)
-        Me.AdxRibbonGroup7.Id = "adxRibbonGroup_b1b7b2d093cb4814b02c635617e6fdae"
-        Me.AdxRibbonGroup7.ImageTransparentColor = System.Drawing.Color.Transparent
-        Me.AdxRibbonGroup7.Ribbons = CType(524288, AddinExpress.MSO.ADXRibbons)
+        Me.AdxRibbonGroupEmployeeSetup.Caption = "Employee Setup"
+        Me.AdxRibbonGroupEmployeeSetup.Controls.Add(Me.AdxRibbonButtonESPrev)
+        Me.AdxRibbonGroupEmployeeSetup.Controls.Add(Me.AdxRibbonButtonESNext)
+        Me.AdxRibbonGroupEmployeeSetup.Controls.Add(Me.AdxRibbonButtonESIndex)
+        Me.AdxRibbonGroupEmployeeSetup.Controls.Add(Me.AdxRibbonButtonESAdd)
+        Me.AdxRibbonGroupEmployeeSetup.Controls.Add(Me.AdxRibbonButtonESSave)
+        Me.AdxRibbonGroupEmployeeSetup.Controls.Add(Me.AdxRibbonButtonESExit)
+        Me.AdxRibbonGroupEmployeeSetup.Controls.Add(Me.AdxRibbonButtonESPayslip)
+        Me.AdxRibbonGroupEmployeeSetup.Id = "adxRibbonGroup_b1b7b2d093cb4814b02c635617e6fdae"
+        Me.AdxRibbonGroupEmployeeSetup.ImageTransparentColor = System.Drawing.Color.Transparent
+        Me.AdxRibbonGroupEmployeeSetup.Ribbons = CType(524288, AddinExpress.MSO.ADXRibbons)
         '
         'AdxRibbonButtonESPrev
         '

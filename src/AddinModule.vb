@@ -74,7 +74,7 @@ Partial Public Class AddinModule
     Friend WithEvents AdxRibbonButtonEmpIndSelect As ADXRibbonButton
     Friend WithEvents AdxRibbonButtonEmpIndExit As ADXRibbonButton
     Friend WithEvents AdxRibbonTabEmployeeSetup As ADXRibbonTab
-    Friend WithEvents AdxRibbonGroup7 As ADXRibbonGroup
+    Friend WithEvents AdxRibbonGroupEmployeeSetup As ADXRibbonGroup
     Friend WithEvents AdxRibbonButtonESPrev As ADXRibbonButton
     Friend WithEvents AdxRibbonButtonESNext As ADXRibbonButton
     Friend WithEvents AdxRibbonButtonESIndex As ADXRibbonButton
