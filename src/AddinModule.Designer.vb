@@ -43,7 +43,7 @@ Partial Class AddinModule
         Me.AdxRibbonButtonCosetupDelete = New AddinExpress.MSO.ADXRibbonButton(Me.components)
         Me.AdxRibbonButtonCosetupExit = New AddinExpress.MSO.ADXRibbonButton(Me.components)
         Me.AdxRibbonEmployeeIndex = New AddinExpress.MSO.ADXRibbonTab(Me.components)
-        Me.AdxRibbonEmployeIndex = New AddinExpress.MSO.ADXRibbonGroup(Me.components)
+        Me.AdxRibbonGroupEmployeeIndex = New AddinExpress.MSO.ADXRibbonGroup(Me.components)
         Me.AdxRibbonButtonEmpIndSelect = New AddinExpress.MSO.ADXRibbonButton(Me.components)
         Me.ImageListEmployee = New System.Windows.Forms.ImageList(Me.components)
         Me.AdxRibbonButtonEmpIndDelete = New AddinExpress.MSO.ADXRibbonButton(Me.components)
@@ -478,23 +478,23 @@ Partial Class AddinModule
         'AdxRibbonEmployeeIndex
         '
         Me.AdxRibbonEmployeeIndex.Caption = "Payroll Employee Index"
-        Me.AdxRibbonEmployeeIndex.Controls.Add(Me.AdxRibbonEmployeIndex)
+        Me.AdxRibbonEmployeeIndex.Controls.Add(Me.AdxRibbonGroupEmployeeIndex)
         Me.AdxRibbonEmployeeIndex.Id = "adxRibbonTab_2cd60f0a868b43268b9c1d9cb710a31f"
         Me.AdxRibbonEmployeeIndex.Ribbons = CType(524288, AddinExpress.MSO.ADXRibbons)
         Me.AdxRibbonEmployeeIndex.Visible = False
         '
-        'AdxRibbonEmployeIndex
+        'AdxRibbonGroupEmployeeIndex
         '
-        Me.AdxRibbonEmployeIndex.Caption = "Employe Index"
-        Me.AdxRibbonEmployeIndex.Controls.Add(Me.AdxRibbonButtonEmpIndSelect)
-        Me.AdxRibbonEmployeIndex.Controls.Add(Me.AdxRibbonButtonEmpIndDelete)
-        Me.AdxRibbonEmployeIndex.Controls.Add(Me.AdxRibbonButtonEmpIndAdd)
-        Me.AdxRibbonEmployeIndex.Controls.Add(Me.AdxRibbonButtonEmpIndSort)
-        Me.AdxRibbonEmployeIndex.Controls.Add(Me.AdxRibbonButtonEmpIndSearch)
-        Me.AdxRibbonEmployeIndex.Controls.Add(Me.AdxRibbonButtonEmpIndExit)
-        Me.AdxRibbonEmployeIndex.Id = "adxRibbonGroup_3e90492e87fd4fc680bf7078e61bd98e"
-        Me.AdxRibbonEmployeIndex.ImageTransparentColor = System.Drawing.Color.Transparent
-        Me.AdxRibbonEmployeIndex.Ribbons = CType(524288, AddinExpress.MSO.ADXRibbons)
+        Me.AdxRibbonGroupEmployeeIndex.Caption = "Employe Index"
+        Me.AdxRibbonGroupEmployeeIndex.Controls.Add(Me.AdxRibbonButtonEmpIndSelect)
+        Me.AdxRibbonGroupEmployeeIndex.Controls.Add(Me.AdxRibbonButtonEmpIndDelete)
+        Me.AdxRibbonGroupEmployeeIndex.Controls.Add(Me.AdxRibbonButtonEmpIndAdd)
+        Me.AdxRibbonGroupEmployeeIndex.Controls.Add(Me.AdxRibbonButtonEmpIndSort)
+        Me.AdxRibbonGroupEmployeeIndex.Controls.Add(Me.AdxRibbonButtonEmpIndSearch)
+        Me.AdxRibbonGroupEmployeeIndex.Controls.Add(Me.AdxRibbonButtonEmpIndExit)
+        Me.AdxRibbonGroupEmployeeIndex.Id = "adxRibbonGroup_3e90492e87fd4fc680bf7078e61bd98e"
+        Me.AdxRibbonGroupEmployeeIndex.ImageTransparentColor = System.Drawing.Color.Transparent
+        Me.AdxRibbonGroupEmployeeIndex.Ribbons = CType(524288, AddinExpress.MSO.ADXRibbons)
         '
         'AdxRibbonButtonEmpIndSelect
         '

@@ -61,11 +61,7 @@ Partial Public Class AddinModule
     Friend WithEvents AdxRibbonButtonCosetupChgDir As ADXRibbonButton
     Friend WithEvents AdxRibbonButtonCosetupDelete As ADXRibbonButton
     Friend WithEvents AdxRibbonButtonCosetupExit As ADXRibbonButton
-    ''' <summary>
-    ''' This field is a group, not the tab declared as AdxRibbonEmployeeIndex. The two names
-    ''' differ by only one letter, so check the type before using either one.
-    ''' </summary>
-    Friend WithEvents AdxRibbonEmployeIndex As ADXRibbonGroup
+    Friend WithEvents AdxRibbonGroupEmployeeIndex As ADXRibbonGroup
     Friend WithEvents AdxRibbonButtonEmpIndDelete As ADXRibbonButton
     Friend WithEvents ImageListEmployee As System.Windows.Forms.ImageList
     Friend WithEvents AdxRibbonButtonEmpIndAdd As ADXRibbonButton
